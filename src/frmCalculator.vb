@@ -420,13 +420,13 @@ Public Class frmCalculator
 
     Private Sub btnSignSwitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSignSwitch.Click
 
-        ' Only allowed while typing. The negated value also replaces OperandHolder1.
+        ' Only allowed while typing.
         If InputStatus = False Then
 
             If txtCalcEntryResult.Text.Length > 0 Then
 
-                OperandHolder1 = -1.0R * CDbl(txtCalcEntryResult.Text)
-                txtCalcEntryResult.Text = CStr(OperandHolder1)
+                Memory = -1.0R * CDbl(txtCalcEntryResult.Text)
+                txtCalcEntryResult.Text = CStr(Memory)
 
             End If
 

@@ -102,6 +102,13 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
+    Public Sub SignSwitchLeavesHeldOperand()
+        Assert.Equal("2", Press("5", "+", "3", "+ <--> -", "="))
+        Press("Clear all")
+        Assert.Equal("2", Press("3", "+ <--> -", "+", "5", "="))
+    End Sub
+
+    <Fact>
     Public Sub BackspaceOverPointAllowsNewPoint()
         Assert.Equal("2.", Press("2", ".", "5", "Backspace"))
         Assert.Empty(PressClosingBoxes("Backspace", "."))
