@@ -92,7 +92,18 @@ Public Class frmCalculator
         If DecimalButtonClicked = False Then
 
             DecimalButtonClicked = True
-            txtCalcEntryResult.Text += "."
+
+            ' A point after a result, or on an empty display, starts a new entry "0.".
+            If InputStatus = False AndAlso txtCalcEntryResult.Text.Length <> 0 Then
+
+                txtCalcEntryResult.Text += "."
+
+            Else
+
+                txtCalcEntryResult.Text = "0."
+                InputStatus = False
+
+            End If
 
         Else
 
@@ -349,7 +360,7 @@ Public Class frmCalculator
 
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
 
-        If txtCalcEntryResult.Text.Length <> 0 AndAlso OperandHolder1 <> 0.0R Then
+        If txtCalcEntryResult.Text.Length <> 0 AndAlso (OperandHolder1 <> 0.0R OrElse CurrentFunction <> String.Empty) Then
 
             CalculateTotals()
             ' With no pending function, the next operator takes the display as a fresh first
@@ -413,6 +424,7 @@ Public Class frmCalculator
             Memory = Math.Sqrt(Memory)
             txtCalcEntryResult.Text = CStr(Memory)
             DecimalButtonClicked = False
+            InputStatus = True
 
         End If
 
@@ -443,6 +455,7 @@ Public Class frmCalculator
             Memory = 1.0R / Memory
             txtCalcEntryResult.Text = CStr(Memory)
             DecimalButtonClicked = False
+            InputStatus = True
 
         End If
 
@@ -463,6 +476,13 @@ Public Class frmCalculator
 
             Dim intLength As Integer = txtCalcEntryResult.Text.Length
             txtCalcEntryResult.Text = txtCalcEntryResult.Text.Remove(intLength - 1, 1)
+
+            ' A sign left alone is no number, so it goes with the last digit.
+            If txtCalcEntryResult.Text = "-" Then
+
+                txtCalcEntryResult.Text = String.Empty
+
+            End If
 
         End If
 

@@ -68,6 +68,7 @@ Public Class CalculatorTests
     Public Sub DigitAfterResultStartsNewEntry()
         Assert.Equal("7", Press("2", "+", "5", "="))
         Assert.Equal("4", Press("4"))
+        Assert.Equal("0.", Press("/", "8", "=", "."))
     End Sub
 
     <Fact>
@@ -75,6 +76,8 @@ Public Class CalculatorTests
         Assert.Equal("2.5", Press("2", ".", "5"))
         Assert.Equal({"Error"}, PressClosingBoxes("."))
         Assert.Equal("2.5", form.txtCalcEntryResult.Text)
+        Assert.Equal("0.", Press("Clear all", "."))
+        Assert.Equal("", Press("+"))
     End Sub
 
     <Fact>
@@ -84,6 +87,7 @@ Public Class CalculatorTests
         Assert.Equal("6", Press("-", "3", "="))
         Assert.Equal("24", Press("X", "4", "="))
         Assert.Equal("3", Press("/", "8", "="))
+        Assert.Equal("-3", Press("Clear all", "5", "-", "5", "-", "3", "="))
     End Sub
 
     <Fact>
@@ -94,11 +98,13 @@ Public Class CalculatorTests
     <Fact>
     Public Sub SquareRoot()
         Assert.Equal("4", Press("1", "6", "Sq root"))
+        Assert.Equal("5", Press("5"))
     End Sub
 
     <Fact>
     Public Sub Inverse()
         Assert.Equal("0.25", Press("4", "1/x"))
+        Assert.Equal("0.5", Press(".", "5"))
     End Sub
 
     <Fact>
@@ -113,6 +119,7 @@ Public Class CalculatorTests
         Assert.Equal("2.", Press("2", ".", "5", "Backspace"))
         Assert.Empty(PressClosingBoxes("Backspace", "."))
         Assert.Equal("2.", form.txtCalcEntryResult.Text)
+        Assert.Equal("", Press("Clear all", "5", "+ <--> -", "Backspace"))
     End Sub
 
     <Fact>
