@@ -44,7 +44,7 @@ Partial Class frmCalculator
         Me.btnInverse = New System.Windows.Forms.Button()
         Me.btnSignSwitch = New System.Windows.Forms.Button()
         Me.btnSquareRoot = New System.Windows.Forms.Button()
-        Me.btnSquare = New System.Windows.Forms.Button()
+        Me.btnPowerOf = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.btnClearAll = New System.Windows.Forms.Button()
         Me.btnClearLast = New System.Windows.Forms.Button()
@@ -251,7 +251,7 @@ Partial Class frmCalculator
         Me.grpSpecial.Controls.Add(Me.btnInverse)
         Me.grpSpecial.Controls.Add(Me.btnSignSwitch)
         Me.grpSpecial.Controls.Add(Me.btnSquareRoot)
-        Me.grpSpecial.Controls.Add(Me.btnSquare)
+        Me.grpSpecial.Controls.Add(Me.btnPowerOf)
         Me.grpSpecial.Location = New System.Drawing.Point(228, 108)
         Me.grpSpecial.Name = "grpSpecial"
         Me.grpSpecial.Size = New System.Drawing.Size(216, 97)
@@ -289,15 +289,15 @@ Partial Class frmCalculator
         Me.btnSquareRoot.Text = "Sq root"
         Me.btnSquareRoot.UseVisualStyleBackColor = True
         '
-        'btnSquare
+        'btnPowerOf
         '
-        Me.btnSquare.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnSquare.Location = New System.Drawing.Point(6, 19)
-        Me.btnSquare.Name = "btnSquare"
-        Me.btnSquare.Size = New System.Drawing.Size(99, 33)
-        Me.btnSquare.TabIndex = 20
-        Me.btnSquare.Text = "X^"
-        Me.btnSquare.UseVisualStyleBackColor = True
+        Me.btnPowerOf.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPowerOf.Location = New System.Drawing.Point(6, 19)
+        Me.btnPowerOf.Name = "btnPowerOf"
+        Me.btnPowerOf.Size = New System.Drawing.Size(99, 33)
+        Me.btnPowerOf.TabIndex = 20
+        Me.btnPowerOf.Text = "X^"
+        Me.btnPowerOf.UseVisualStyleBackColor = True
         '
         'GroupBox1
         '
@@ -397,7 +397,7 @@ Partial Class frmCalculator
     Friend WithEvents grpSpecial As System.Windows.Forms.GroupBox
     Friend WithEvents btnSignSwitch As System.Windows.Forms.Button
     Friend WithEvents btnSquareRoot As System.Windows.Forms.Button
-    Friend WithEvents btnSquare As System.Windows.Forms.Button
+    Friend WithEvents btnPowerOf As System.Windows.Forms.Button
     Friend WithEvents btnInverse As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents btnClearLast As System.Windows.Forms.Button

@@ -391,7 +391,7 @@ Public Class frmCalculator
 
     End Sub
 
-    Private Sub btnSquare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSquare.Click
+    Private Sub btnPowerOf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPowerOf.Click
 
         If txtCalcEntryResult.Text.Length <> 0 Then
 
