@@ -45,14 +45,14 @@ Partial Class frmCalculator
         Me.btnSignSwitch = New System.Windows.Forms.Button()
         Me.btnSquareRoot = New System.Windows.Forms.Button()
         Me.btnPowerOf = New System.Windows.Forms.Button()
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.grpClear = New System.Windows.Forms.GroupBox()
         Me.btnClearAll = New System.Windows.Forms.Button()
         Me.btnClearLast = New System.Windows.Forms.Button()
         Me.btnBackspace = New System.Windows.Forms.Button()
         Me.btn10 = New System.Windows.Forms.Button()
         Me.grpNumbers.SuspendLayout()
         Me.grpSpecial.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
+        Me.grpClear.SuspendLayout()
         Me.SuspendLayout()
         '
         'txtCalcEntryResult
@@ -299,17 +299,17 @@ Partial Class frmCalculator
         Me.btnPowerOf.Text = "X^"
         Me.btnPowerOf.UseVisualStyleBackColor = True
         '
-        'GroupBox1
+        'grpClear
         '
-        Me.GroupBox1.Controls.Add(Me.btnBackspace)
-        Me.GroupBox1.Controls.Add(Me.btnClearAll)
-        Me.GroupBox1.Controls.Add(Me.btnClearLast)
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 44)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(434, 58)
-        Me.GroupBox1.TabIndex = 20
-        Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "Clear"
+        Me.grpClear.Controls.Add(Me.btnBackspace)
+        Me.grpClear.Controls.Add(Me.btnClearAll)
+        Me.grpClear.Controls.Add(Me.btnClearLast)
+        Me.grpClear.Location = New System.Drawing.Point(12, 44)
+        Me.grpClear.Name = "grpClear"
+        Me.grpClear.Size = New System.Drawing.Size(434, 58)
+        Me.grpClear.TabIndex = 20
+        Me.grpClear.TabStop = False
+        Me.grpClear.Text = "Clear"
         '
         'btnClearAll
         '
@@ -357,7 +357,7 @@ Partial Class frmCalculator
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(458, 295)
-        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.grpClear)
         Me.Controls.Add(Me.grpSpecial)
         Me.Controls.Add(Me.grpNumbers)
         Me.Controls.Add(Me.btnEquals)
@@ -371,7 +371,7 @@ Partial Class frmCalculator
         Me.Text = "Calculator"
         Me.grpNumbers.ResumeLayout(False)
         Me.grpSpecial.ResumeLayout(False)
-        Me.GroupBox1.ResumeLayout(False)
+        Me.grpClear.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -399,7 +399,7 @@ Partial Class frmCalculator
     Friend WithEvents btnSquareRoot As System.Windows.Forms.Button
     Friend WithEvents btnPowerOf As System.Windows.Forms.Button
     Friend WithEvents btnInverse As System.Windows.Forms.Button
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpClear As System.Windows.Forms.GroupBox
     Friend WithEvents btnClearLast As System.Windows.Forms.Button
     Friend WithEvents btnClearAll As System.Windows.Forms.Button
     Friend WithEvents btnBackspace As System.Windows.Forms.Button
