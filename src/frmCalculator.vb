@@ -465,7 +465,7 @@ Public Class frmCalculator
 
         If txtCalcEntryResult.Text.Length > 0 Then
 
-            Dim strLastDigit As String = CStr(txtCalcEntryResult.Text.Chars(txtCalcEntryResult.Text.Length - 1))
+            Dim strLastDigit As String = txtCalcEntryResult.Text.Chars(txtCalcEntryResult.Text.Length - 1)
 
             ' Removing the point lets a new one be typed.
             If strLastDigit = "." Then
@@ -474,8 +474,7 @@ Public Class frmCalculator
 
             End If
 
-            Dim intLength As Integer = txtCalcEntryResult.Text.Length
-            txtCalcEntryResult.Text = txtCalcEntryResult.Text.Remove(intLength - 1, 1)
+            txtCalcEntryResult.Text = txtCalcEntryResult.Text.Remove(txtCalcEntryResult.Text.Length - 1, 1)
 
             ' A sign left alone is no number, so it goes with the last digit.
             If txtCalcEntryResult.Text = "-" Then
